@@ -50,7 +50,7 @@ Partial Public Class Form1
 
 
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, _
-        ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
+        ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles Web.DocumentCompleted
         'アドレスバーにURLを表示する
 
         adrs.Text = Web.Url.ToString
@@ -232,7 +232,10 @@ ByVal e As System.EventArgs) Handles 更新ToolStripMenuItem1.Click
     End Sub
     Private Sub Web_Navigated(ByVal sender As System.Object, _
    ByVal e As System.Windows.Forms.WebBrowserNavigatedEventArgs) Handles Web.Navigated
-
+        ' A page on the access block list is replaced by a local notice, as NavError does for 404.
+        If Accessstoplist.IsBlocked(e.Url.ToString) Then
+            Web.DocumentText = "<title>アクセス禁止</title><samp><h3>アクセス禁止</h3><br>このページへのアクセスは禁止されています。</samp>"
+        End If
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -369,4 +369,20 @@ Public Class 設定
             End If
         End If
     End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        ie_ichiji.Checked = True
+        password.Checked = True
+        form_data.Checked = True
+        cookie.Checked = True
+        etsuranrireki.Checked = True
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        ie_ichiji.Checked = False
+        password.Checked = False
+        form_data.Checked = False
+        cookie.Checked = False
+        etsuranrireki.Checked = False
+    End Sub
 End Class
