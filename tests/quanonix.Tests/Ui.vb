@@ -35,6 +35,7 @@ Friend Module Ui
             Sub()
                 Dim pending As New Queue(Of Action(Of Form))(answers)
                 Dim last As Form = Nothing
+                Dim candidate As Form = Nothing
                 Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
                 AddHandler timer.Tick,
                     Sub()
@@ -42,7 +43,10 @@ Friend Module Ui
                         For Each f As Form In Application.OpenForms
                             If f.Modal AndAlso f.Visible Then top = f
                         Next
-                        If top Is Nothing OrElse top Is last OrElse pending.Count = 0 Then Return
+                        ' A form is answered on the second tick that finds it on top, inside its own loop.
+                        Dim settled As Boolean = top Is candidate
+                        candidate = top
+                        If top Is Nothing OrElse top Is last OrElse pending.Count = 0 OrElse Not settled Then Return
                         last = top
                         Dim field As FieldInfo = top.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                         seen.Add(If(field Is Nothing, top.Text, CStr(field.GetValue(top))))
