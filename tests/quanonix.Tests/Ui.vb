@@ -9,7 +9,7 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ui
 
-    Private ReadOnly home As String = Path.Combine(Path.GetTempPath(), "quanonix-tests-home")
+    Private ReadOnly home As String = Path.Combine(Path.GetTempPath(), "quanonix-tests-" & Guid.NewGuid().ToString("N"))
 
     ''' <summary>
     ''' Keeps My.Settings away from the user's own (Mono keeps them under HOME), and starts from
