@@ -87,4 +87,15 @@ Public Class SettingsTests
         Assert.Equal(0.4, opacity, 2)
     End Sub
 
+    <Fact>
+    Public Sub SavingOneChangedSettingKeepsTheDefaultsOfTheOthers()
+        ' A settings object of its own, so that no other test has touched ツールバー表示.
+        Dim settings As New MySettings()
+        settings.ステータスバー表示 = "no"
+        settings.Save()
+        settings.Reload()
+        Assert.Equal("no", settings.ステータスバー表示)
+        Assert.Equal("yes", settings.ツールバー表示)
+    End Sub
+
 End Class
