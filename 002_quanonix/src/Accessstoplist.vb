@@ -7,41 +7,42 @@ Public Class Accessstoplist
         "リスト11", "リスト12", "リスト13", "リスト14", "リスト15", "リスト16", "リスト17", "リスト18", "リスト19", "リスト20"}
 
     ''' <summary>
-    ''' True when the address contains one of the non-empty entries.
+    ''' The non-empty entries of the list, in order.
     ''' </summary>
-    Friend Shared Function IsBlocked(ByVal address As String) As Boolean
+    Friend Shared Function Entries() As List(Of String)
+        Dim found As New List(Of String)
         For Each name As String In Names
-            Dim entry As String = CStr(My.Settings(name))
-            If entry <> "" AndAlso address.Contains(entry) Then
-                Return True
+            If CStr(My.Settings(name)) <> "" Then
+                found.Add(CStr(My.Settings(name)))
             End If
         Next
-        Return False
+        Return found
+    End Function
+
+    ''' <summary>
+    ''' True when the address contains one of the entries.
+    ''' </summary>
+    Friend Shared Function IsBlocked(ByVal address As String) As Boolean
+        Return Entries().Exists(Function(entry) address.Contains(entry))
     End Function
 
     Private Sub Accessstoplist_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim entries As New List(Of String)
-        For Each name As String In Names
-            If CStr(My.Settings(name)) <> "" Then
-                entries.Add(CStr(My.Settings(name)))
-            End If
-        Next
-        EntryBox.Text = String.Join(vbCrLf, entries)
+        EntryBox.Text = String.Join(vbCrLf, Entries())
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim entries As New List(Of String)
+        Dim given As New List(Of String)
         For Each line As String In EntryBox.Lines
             If line.Trim() <> "" Then
-                entries.Add(line.Trim())
+                given.Add(line.Trim())
             End If
         Next
-        If entries.Count > Names.Length Then
+        If given.Count > Names.Length Then
             MessageBox.Show("登録できるのは" & Names.Length & "件までです。", "軽量ブラウザ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
         For i As Integer = 0 To Names.Length - 1
-            My.Settings(Names(i)) = If(i < entries.Count, entries(i), "")
+            My.Settings(Names(i)) = If(i < given.Count, given(i), "")
         Next
         My.Settings.Save()
         Me.Close()
