@@ -352,6 +352,7 @@ MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                 Me.Text = "軽量ブラウザ"
                 Dim f As New err
                 f.ShowDialog(Me)
+                f.Dispose()
             End If
 
 
@@ -424,10 +425,12 @@ MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
             Cursor = Cursors.WaitCursor
             Dim fps As New PasswordSettingsForm
             fps.ShowDialog()
+            fps.Dispose()
             Cursor = Cursors.Default
         Else
             Dim f As New パスワード認証
             f.ShowDialog()
+            f.Dispose()
         End If
     End Sub
 
@@ -440,6 +443,7 @@ MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                 Cursor = Cursors.WaitCursor
                 Dim fre As New Reset
                 fre.ShowDialog()
+                fre.Dispose()
                 Cursor = Cursors.Default
             Case Else
                 MessageBox.Show("パスワードが設定されていません。", "軽量ブラウザ",

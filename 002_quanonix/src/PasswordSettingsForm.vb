@@ -1,4 +1,31 @@
 Public Class PasswordSettingsForm
+
+    ' パスワード認証で確かめたパスワード。設定には照合用の値しか残らないので、編集画面にはこれを表示する
+    Friend 確認済みパスワード As String = ""
+
+    ''' <summary>
+    ''' The value saved as My.Settings.パスワード: a random salt and the PBKDF2 (SHA-256) hash of the
+    ''' password, so that the settings file does not hold the password itself.
+    ''' </summary>
+    Friend Shared Function ハッシュ化(ByVal password As String) As String
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, 16, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return "PBKDF2:" & Convert.ToBase64String(kdf.Salt) & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' True when entry is the password that My.Settings.パスワード holds. A value saved before it was
+    ''' hashed, and the empty value of no password, are compared as they stand.
+    ''' </summary>
+    Friend Shared Function 照合(ByVal entry As String) As Boolean
+        Dim stored As String = My.Settings.パスワード
+        If Not stored.StartsWith("PBKDF2:") Then Return entry = stored
+        Dim parts() As String = stored.Split(":"c)
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(entry, Convert.FromBase64String(parts(1)), 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(kdf.GetBytes(32)) = parts(2)
+        End Using
+    End Function
+
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.Close()
@@ -13,8 +40,8 @@ Public Class PasswordSettingsForm
 
         'パスワード設定済みならば、編集画面にする
         If My.Settings.パスワード有無 = 1 Then
-            Me.PasswordBox.Text = My.Settings.パスワード
-            Me.ConfirmPasswordBox.Text = My.Settings.パスワード
+            Me.PasswordBox.Text = 確認済みパスワード
+            Me.ConfirmPasswordBox.Text = 確認済みパスワード
             Me.HintBox.Text = My.Settings.パスワードヒント
             Me.Text = "パスワード編集"
         End If
@@ -32,7 +59,7 @@ Public Class PasswordSettingsForm
             'パスワードが一致していれば、パスワードを登録
             If (PasswordBox.Text = ConfirmPasswordBox.Text) Then
                 Me.Cursor = Cursors.WaitCursor
-                My.Settings.パスワード = PasswordBox.Text
+                My.Settings.パスワード = ハッシュ化(PasswordBox.Text)
                 My.Settings.パスワードヒント = HintBox.Text
                 My.Settings.パスワード有無 = 1
                 My.Settings.Save()

@@ -10,12 +10,8 @@ Public Class Reset
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim strPas As String
-
-        'パスワードを読み込む
-        strPas = My.Settings.パスワード
-
-        If (PasswordBox.Text = strPas) Then
+        'パスワードを照合する
+        If PasswordSettingsForm.照合(PasswordBox.Text) Then
 
             Me.Cursor = Cursors.WaitCursor
 

@@ -13,7 +13,7 @@ TRY2:
             ' The page currently shown in the main window is fetched again here, so the source
             ' reflects that URL at the moment this runs.
             Dim url As String = Form1.Web.Url.ToString
-            Dim mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(url)
             ' エンコード 0, 1 and 2 select UTF-8, EUC-JP and Shift_JIS. Any other value downloads
             ' nothing into kekka and leaves its text unchanged.
             If My.Settings.エンコード = 0 Then
@@ -37,6 +37,7 @@ TRY2:
                 mystream.Close()
                 kekka.Text = s
             End If
+            End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
                 GoTo TRY2
@@ -55,7 +56,7 @@ TRY2:
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
             Dim url As String = Form1.Web.Url.ToString
-            Dim mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(url)
             If My.Settings.エンコード = 0 Then
                 Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
                 Dim s As String = sr.ReadToEnd()
@@ -75,6 +76,7 @@ TRY2:
                 mystream.Close()
                 kekka.Text = s
             End If
+            End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
                 GoTo TRY2
@@ -135,7 +137,8 @@ TRY2:
         On Error Resume Next
         Dim copy As String = kekka.SelectedText
         Clipboard.SetText(copy)
-        kekka.SelectedText = ""
+        ' The text is removed only once it is on the clipboard.
+        If Information.Err.Number = 0 Then kekka.SelectedText = ""
     End Sub
 
     ''' <summary>
@@ -174,7 +177,7 @@ TRY2:
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
             Dim url As String = Form1.Web.Url.ToString
-            Dim mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(url)
             If My.Settings.エンコード = 0 Then
                 Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
                 Dim s As String = sr.ReadToEnd()
@@ -194,6 +197,7 @@ TRY2:
                 mystream.Close()
                 kekka.Text = s
             End If
+            End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
                 GoTo TRY2

@@ -346,23 +346,28 @@ Public Class 設定
                     ' after all of them finish.
                     Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 8")
                     exp.WaitForExit()
+                    exp.Dispose()
                 End If
                 If password.Checked = True Then
                     Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 32")
                     exp.WaitForExit()
+                    exp.Dispose()
                 End If
 
                 If form_data.Checked = True Then
                     Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 16")
                     exp.WaitForExit()
+                    exp.Dispose()
                 End If
                 If cookie.Checked = True Then
                     Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 2")
                     exp.WaitForExit()
+                    exp.Dispose()
                 End If
                 If etsuranrireki.Checked = True Then
                     Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 1")
                     exp.WaitForExit()
+                    exp.Dispose()
                 End If
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("ブラウザーの痕跡削除が完了しました。", "軽量ブラウザ", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -18,7 +18,7 @@ Public Class パスワード認証
 
         ' On a match, this dialog closes first and the settings form then opens modally from
         ' inside this handler. The handler returns only after the settings form is closed.
-        If TextBox1.Text = My.Settings.パスワード Then
+        If PasswordSettingsForm.照合(TextBox1.Text) Then
 
             ' ダイアログを閉じる
             Me.Close()
@@ -31,7 +31,9 @@ Public Class パスワード認証
 
             ' パスワードフォーム 
             Dim パスワード As New PasswordSettingsForm
+            パスワード.確認済みパスワード = TextBox1.Text
             パスワード.ShowDialog()
+            パスワード.Dispose()
 
             ' 待ち画面解除 
             Me.Cursor = Cursors.Default

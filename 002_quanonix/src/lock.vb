@@ -4,7 +4,7 @@ Public Class lock
     Private unlocked As Boolean = False
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If PasswordBox.Text = My.Settings.パスワード Then
+        If PasswordSettingsForm.照合(PasswordBox.Text) Then
             unlocked = True
             Me.Close()
         Else

@@ -18,7 +18,7 @@ Public Class sauceurl
             Dim ur As String = pas.Text
             ' OpenRead throws for unreachable or relative addresses; the Catch below reports the
             ' entered text.
-            Dim MyFile As Stream = ps.OpenRead(ur)
+            Using MyFile As Stream = ps.OpenRead(ur)
 
             ' Setting 0 decodes as UTF-8, 1 as EUC-JP, 2 as Shift_JIS; any other value fills
             ' nothing but still closes the dialog.
@@ -41,6 +41,7 @@ Public Class sauceurl
                 MyFile.Close()
                 Sauce.kekka.Text = content
             End If
+            End Using
             ' On failure this is skipped, so the dialog stays open for another try.
             Me.Close()
         Catch ex As Exception

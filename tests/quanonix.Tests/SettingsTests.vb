@@ -37,6 +37,8 @@ Public Class SettingsTests
     <Fact>
     Public Sub PasswordIsSetThenEditedBehindTheCheckThenReset()
         MySettings.Default.パスワード有無 = 0
+        Dim stored As String = Nothing
+        Dim shownForEditing As String = Nothing
         Dim seen = Ui.WithBrowser(
             Sub(browser)
                 browser.パスワード設定ToolStripMenuItem.PerformClick()
@@ -59,7 +61,11 @@ Public Class SettingsTests
                 CType(f, Global.quanonix.パスワード認証).TextBox1.Text = "secret"
                 CType(f, Global.quanonix.パスワード認証).Button1.PerformClick()
             End Sub,
-            Sub(f) CType(f, Global.quanonix.PasswordSettingsForm).Button1.PerformClick(),
+            Sub(f)
+                stored = MySettings.Default.パスワード
+                shownForEditing = CType(f, Global.quanonix.PasswordSettingsForm).ConfirmPasswordBox.Text
+                CType(f, Global.quanonix.PasswordSettingsForm).Button1.PerformClick()
+            End Sub,
             Sub(f)
                 CType(f, Global.quanonix.Reset).PasswordBox.Text = "secret"
                 CType(f, Global.quanonix.Reset).Button1.PerformClick()
@@ -67,6 +73,8 @@ Public Class SettingsTests
             Ui.Answer(DialogResult.OK))
         Assert.Equal({"パスワード設定", "パスワードが一致しません。", "パスワード設定", "パスワードを設定しました。",
                       "パスワード認証", "パスワード編集", "パスワードのリセット", "パスワードを削除しました。"}, seen)
+        Assert.DoesNotContain("secret", stored)
+        Assert.Equal("secret", shownForEditing)
         Assert.Equal(0, MySettings.Default.パスワード有無)
         Assert.Equal("", MySettings.Default.パスワード)
     End Sub
