@@ -97,13 +97,13 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SavingOneChangedSettingKeepsTheDefaultsOfTheOthers()
-        ' A settings object of its own, so that no other test has touched ツールバー表示.
+        ' A settings object of its own, and メニューバー表示, which no other test saves as "no".
         Dim settings As New MySettings()
         settings.ステータスバー表示 = "no"
         settings.Save()
         settings.Reload()
         Assert.Equal("no", settings.ステータスバー表示)
-        Assert.Equal("yes", settings.ツールバー表示)
+        Assert.Equal("yes", settings.メニューバー表示)
     End Sub
 
 End Class
