@@ -8,9 +8,11 @@ Public Class PasswordSettingsForm
     ''' password, so that the settings file does not hold the password itself.
     ''' </summary>
     Friend Shared Function ハッシュ化(ByVal password As String) As String
-        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, 16, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
-            Return "PBKDF2:" & Convert.ToBase64String(kdf.Salt) & ":" & Convert.ToBase64String(kdf.GetBytes(32))
+        Dim salt(15) As Byte
+        Using random As New Security.Cryptography.RNGCryptoServiceProvider()
+            random.GetBytes(salt)
         End Using
+        Return "PBKDF2:" & Convert.ToBase64String(salt) & ":" & 導出(password, salt)
     End Function
 
     ''' <summary>
@@ -21,8 +23,13 @@ Public Class PasswordSettingsForm
         Dim stored As String = My.Settings.パスワード
         If Not stored.StartsWith("PBKDF2:") Then Return entry = stored
         Dim parts() As String = stored.Split(":"c)
-        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(entry, Convert.FromBase64String(parts(1)), 10000, Security.Cryptography.HashAlgorithmName.SHA256)
-            Return Convert.ToBase64String(kdf.GetBytes(32)) = parts(2)
+        Return 導出(entry, Convert.FromBase64String(parts(1))) = parts(2)
+    End Function
+
+    ' ハッシュ化と照合が同じ条件で導くように、PBKDF2 (SHA-256, 10000 回) はここだけに置く
+    Private Shared Function 導出(ByVal password As String, ByVal salt() As Byte) As String
+        Using kdf As New Security.Cryptography.Rfc2898DeriveBytes(password, salt, 10000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(kdf.GetBytes(32))
         End Using
     End Function
 
