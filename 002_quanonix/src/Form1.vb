@@ -44,12 +44,12 @@ Partial Public Class Form1
 
 
 
-    Private Sub ToolStripTextBox1_KeyDown(ByVal sender As Object, _
+    Private Sub adrs_KeyDown(ByVal sender As Object, _
         ByVal e As System.Windows.Forms.KeyEventArgs) Handles adrs.KeyDown
     End Sub
 
 
-    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, _
+    Private Sub Web_DocumentCompleted(ByVal sender As System.Object, _
         ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles Web.DocumentCompleted
         'アドレスバーにURLを表示する
 

@@ -43,7 +43,7 @@ Public Class PasswordSettingsForm
         Me.Close()
     End Sub
 
-    Private Sub pass_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub PasswordSettingsForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'パスワード設定済みならば、編集画面にする
         If My.Settings.パスワード有無 = 1 Then

@@ -93,9 +93,9 @@ Public Class 設定
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles Cancel, which closes without saving.
+    ''' Cancel closes without saving.
     ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Cancel.Click
+    Private Sub Cancel_Click(sender As Object, e As EventArgs) Handles Cancel.Click
         Me.Close()
     End Sub
 
@@ -103,7 +103,7 @@ Public Class 設定
     ''' OK applies every setting to the stored settings and to the live Form1 and Sauce controls,
     ''' then closes. Its body must stay in step with the Apply handler.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles OkButton.Click
+    Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
         Me.Cursor = Cursors.WaitCursor
         Dim setting As String = startpage.Text
         My.Settings.ホームページ = setting
@@ -192,7 +192,7 @@ Public Class 設定
     ''' <summary>
     ''' Apply does the same work as OK but leaves the dialog open.
     ''' </summary>
-    Private Sub help_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
+    Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Me.Cursor = Cursors.WaitCursor
         Dim setting As String = startpage.Text
         My.Settings.ホームページ = setting
@@ -283,7 +283,7 @@ Public Class 設定
     ''' <summary>
     ''' Copies the address bar text from Form1, so the home page becomes the page currently shown.
     ''' </summary>
-    Private Sub Button1_Click_2(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         startpage.Text = Form1.adrs.Text
     End Sub
 
@@ -314,7 +314,7 @@ Public Class 設定
         End If
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' bb becomes 1 if any item is checked. This stops the confirmation from appearing with
         ' nothing to delete.
         Dim bb As Integer = 0
