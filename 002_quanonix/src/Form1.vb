@@ -302,8 +302,8 @@ MessageBoxDefaultButton.Button1, MessageBoxOptions.DefaultDesktopOnly)
                 ToolStrip1.Visible = False
             End If
 
-            Dim statu As String = My.Settings.ステータスバー表示
-            If statu = "yes" Then
+            Dim statusbar As String = My.Settings.ステータスバー表示
+            If statusbar = "yes" Then
                 ステータスバーToolStripMenuItem.Checked = True
                 ステータス.Visible = True
             Else

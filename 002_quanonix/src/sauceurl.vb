@@ -14,31 +14,31 @@ Public Class sauceurl
         Me.Cursor = Cursors.WaitCursor
 
         Try
-            Dim ps As New WebClient()
-            Dim ur As String = pas.Text
+            Dim myWebClient As New WebClient()
+            Dim url As String = pas.Text
             ' OpenRead throws for unreachable or relative addresses; the Catch below reports the
             ' entered text.
-            Using MyFile As Stream = ps.OpenRead(ur)
+            Using mystream As Stream = myWebClient.OpenRead(url)
 
             ' Setting 0 decodes as UTF-8, 1 as EUC-JP, 2 as Shift_JIS; any other value fills
             ' nothing but still closes the dialog.
             If My.Settings.エンコード = 0 Then
-                Dim sr As New StreamReader(MyFile, Encoding.GetEncoding("UTF-8"))
+                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("UTF-8"))
                 Dim content As String = sr.ReadToEnd()
                 sr.Close()
-                MyFile.Close()
+                mystream.Close()
                 Sauce.kekka.Text = content
             ElseIf My.Settings.エンコード = 1 Then
-                Dim sr As New StreamReader(MyFile, Encoding.GetEncoding("euc-jp"))
+                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("euc-jp"))
                 Dim content As String = sr.ReadToEnd()
                 sr.Close()
-                MyFile.Close()
+                mystream.Close()
                 Sauce.kekka.Text = content
             ElseIf My.Settings.エンコード = 2 Then
-                Dim sr As New StreamReader(MyFile, Encoding.GetEncoding("shift_jis"))
+                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("shift_jis"))
                 Dim content As String = sr.ReadToEnd()
                 sr.Close()
-                MyFile.Close()
+                mystream.Close()
                 Sauce.kekka.Text = content
             End If
             End Using

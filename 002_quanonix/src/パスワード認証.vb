@@ -30,10 +30,10 @@ Public Class パスワード認証
             Me.Cursor = Cursors.WaitCursor
 
             ' パスワードフォーム 
-            Dim パスワード As New PasswordSettingsForm
-            パスワード.確認済みパスワード = TextBox1.Text
-            パスワード.ShowDialog()
-            パスワード.Dispose()
+            Dim form As New PasswordSettingsForm
+            form.確認済みパスワード = TextBox1.Text
+            form.ShowDialog()
+            form.Dispose()
 
             ' 待ち画面解除 
             Me.Cursor = Cursors.Default
@@ -51,13 +51,13 @@ Public Class パスワード認証
     '=============================================================================== 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        Dim ptext As String
+        Dim hint As String
 
-        ptext = My.Settings.パスワードヒント
+        hint = My.Settings.パスワードヒント
 
         ' An empty hint setting is treated as no hint having been set.
-        If ptext <> "" Then
-            MessageBox.Show("パスワードのヒント：" & ptext & "", "軽量ブラウザ", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
+        If hint <> "" Then
+            MessageBox.Show("パスワードのヒント：" & hint & "", "軽量ブラウザ", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
         Else
             MessageBox.Show("パスワードのヒントは設定されていません。", "軽量ブラウザ", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information)
 

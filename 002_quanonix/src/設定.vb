@@ -86,10 +86,10 @@ Public Class 設定
         Const BCM_SETSHIELD As UInt32 = (BCM_FIRST + 12)
         ' Reading Handle creates the button's window if it does not exist yet. HandleRef keeps
         ' Button2 alive until SendMessage returns.
-        Dim ok As HandleRef = New System.Runtime.InteropServices.HandleRef(Me.Button2, Me.Button2.Handle)
+        Dim runButton As HandleRef = New System.Runtime.InteropServices.HandleRef(Me.Button2, Me.Button2.Handle)
 
         Const TRUE_ As UInteger = 1
-        SendMessage(ok, BCM_SETSHIELD, IntPtr.Zero, CType(TRUE_, IntPtr))
+        SendMessage(runButton, BCM_SETSHIELD, IntPtr.Zero, CType(TRUE_, IntPtr))
     End Sub
 
     ''' <summary>
@@ -315,25 +315,25 @@ Public Class 設定
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        ' bb becomes 1 if any item is checked. This stops the confirmation from appearing with
-        ' nothing to delete.
-        Dim bb As Integer = 0
+        ' anyChecked becomes 1 if any item is checked. This stops the confirmation from appearing
+        ' with nothing to delete.
+        Dim anyChecked As Integer = 0
         If ie_ichiji.Checked = True Then
-            bb = 1
+            anyChecked = 1
         End If
         If password.Checked = True Then
-            bb = 1
+            anyChecked = 1
         End If
         If form_data.Checked = True Then
-            bb = 1
+            anyChecked = 1
         End If
         If cookie.Checked = True Then
-            bb = 1
+            anyChecked = 1
         End If
         If etsuranrireki.Checked = True Then
-            bb = 1
+            anyChecked = 1
         End If
-        If bb = 0 Then
+        If anyChecked = 0 Then
             MessageBox.Show("削除する項目が選択されていません。", "軽量ブラウザ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
 
@@ -344,30 +344,30 @@ Public Class 設定
                     ' Each RunDll32 run clears the category of the checkbox above it. WaitForExit
                     ' makes the runs happen one at a time, so the completion message appears only
                     ' after all of them finish.
-                    Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 8")
-                    exp.WaitForExit()
-                    exp.Dispose()
+                    Dim rundll As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 8")
+                    rundll.WaitForExit()
+                    rundll.Dispose()
                 End If
                 If password.Checked = True Then
-                    Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 32")
-                    exp.WaitForExit()
-                    exp.Dispose()
+                    Dim rundll As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 32")
+                    rundll.WaitForExit()
+                    rundll.Dispose()
                 End If
 
                 If form_data.Checked = True Then
-                    Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 16")
-                    exp.WaitForExit()
-                    exp.Dispose()
+                    Dim rundll As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 16")
+                    rundll.WaitForExit()
+                    rundll.Dispose()
                 End If
                 If cookie.Checked = True Then
-                    Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 2")
-                    exp.WaitForExit()
-                    exp.Dispose()
+                    Dim rundll As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 2")
+                    rundll.WaitForExit()
+                    rundll.Dispose()
                 End If
                 If etsuranrireki.Checked = True Then
-                    Dim exp As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 1")
-                    exp.WaitForExit()
-                    exp.Dispose()
+                    Dim rundll As System.Diagnostics.Process = Process.Start("RunDll32", "InetCpl.cpl,ClearMyTracksByProcess 1")
+                    rundll.WaitForExit()
+                    rundll.Dispose()
                 End If
                 Me.Cursor = Cursors.Default
                 MessageBox.Show("ブラウザーの痕跡削除が完了しました。", "軽量ブラウザ", MessageBoxButtons.OK, MessageBoxIcon.Information)
