@@ -74,9 +74,7 @@ Partial Public Class Form1
         ' to WebBrowser.GoHome, which opens the home page configured for the system browser
         ' control.
         If My.Settings.ホームページ設定 = 1 Then
-            Dim settinghome As String
-            settinghome = My.Settings.ホームページ
-            Web.Url = New Uri(settinghome)
+            Web.Url = New Uri(My.Settings.ホームページ)
         Else
             ' Navigates to the system browser home page rather than any address stored by this
             ' program.

@@ -62,8 +62,7 @@ ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         On Error Resume Next
         ' Setting 1 means a custom homepage URL; any other value uses the system home page.
         If My.Settings.ホームページ設定 = 1 Then
-            Dim web_home1 As String = My.Settings.ホームページ
-            Web.url = New Uri(web_home1)
+            Web.Url = New Uri(My.Settings.ホームページ)
         Else
             Web.GoHome()
         End If
@@ -188,8 +187,7 @@ ByVal e As System.EventArgs) Handles ツールバーToolStripMenuItem.Click
         'ホームに表示する
         On Error Resume Next
         If My.Settings.ホームページ設定 = 1 Then
-            Dim web_home1 As String = My.Settings.ホームページ
-            Web.url = New Uri(web_home1)
+            Web.Url = New Uri(My.Settings.ホームページ)
         Else
             Web.GoHome()
         End If

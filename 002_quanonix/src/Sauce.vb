@@ -12,8 +12,7 @@ TRY2:
             Dim myWebClient As New System.Net.WebClient
             ' The page currently shown in the main window is fetched again here, so the source
             ' reflects that URL at the moment this runs.
-            Dim url As String = Form1.Web.Url.ToString
-            Using mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
             ' エンコード 0, 1 and 2 select UTF-8, EUC-JP and Shift_JIS. Any other value downloads
             ' nothing into kekka and leaves its text unchanged.
             If My.Settings.エンコード = 0 Then
@@ -55,8 +54,7 @@ TRY2:
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
-            Dim url As String = Form1.Web.Url.ToString
-            Using mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
             If My.Settings.エンコード = 0 Then
                 Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
                 Dim s As String = sr.ReadToEnd()
@@ -129,14 +127,12 @@ TRY2:
         ' Clipboard.SetText throws on an empty string, so copying with nothing selected is
         ' silently ignored.
         On Error Resume Next
-        Dim copy As String = kekka.SelectedText
-        Clipboard.SetText(copy)
+        Clipboard.SetText(kekka.SelectedText)
     End Sub
 
     Private Sub 切り取りToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 切り取りToolStripMenuItem.Click
         On Error Resume Next
-        Dim copy As String = kekka.SelectedText
-        Clipboard.SetText(copy)
+        Clipboard.SetText(kekka.SelectedText)
         ' The text is removed only once it is on the clipboard.
         If Information.Err.Number = 0 Then kekka.SelectedText = ""
     End Sub
@@ -176,8 +172,7 @@ TRY2:
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
-            Dim url As String = Form1.Web.Url.ToString
-            Using mystream As IO.Stream = myWebClient.OpenRead(url)
+            Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
             If My.Settings.エンコード = 0 Then
                 Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
                 Dim s As String = sr.ReadToEnd()

@@ -15,10 +15,9 @@ Public Class sauceurl
 
         Try
             Dim myWebClient As New WebClient()
-            Dim url As String = pas.Text
             ' OpenRead throws for unreachable or relative addresses; the Catch below reports the
             ' entered text.
-            Using mystream As Stream = myWebClient.OpenRead(url)
+            Using mystream As Stream = myWebClient.OpenRead(pas.Text)
 
             ' Setting 0 decodes as UTF-8, 1 as EUC-JP, 2 as Shift_JIS; any other value fills
             ' nothing but still closes the dialog.

@@ -105,8 +105,7 @@ Public Class 設定
     ''' </summary>
     Private Sub OkButton_Click(sender As Object, e As EventArgs) Handles OkButton.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim setting As String = startpage.Text
-        My.Settings.ホームページ = setting
+        My.Settings.ホームページ = startpage.Text
         If スクリプトエラー.Checked Then
             My.Settings.スクリプトエラー表示有無 = 1
             ' Showing errors means not suppressing them, so the two values are opposite.
@@ -194,8 +193,7 @@ Public Class 設定
     ''' </summary>
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim setting As String = startpage.Text
-        My.Settings.ホームページ = setting
+        My.Settings.ホームページ = startpage.Text
         If スクリプトエラー.Checked Then
             My.Settings.スクリプトエラー表示有無 = 1
             Form1.Web.ScriptErrorsSuppressed = False
