@@ -13,29 +13,29 @@ TRY2:
             ' The page currently shown in the main window is fetched again here, so the source
             ' reflects that URL at the moment this runs.
             Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
-            ' エンコード 0, 1 and 2 select UTF-8, EUC-JP and Shift_JIS. Any other value downloads
-            ' nothing into kekka and leaves its text unchanged.
-            If My.Settings.エンコード = 0 Then
-                ' StreamReader still honours a byte order mark, so a page with a BOM is decoded by
-                ' the BOM, not the chosen encoding.
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 1 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 2 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            End If
+                ' エンコード 0, 1 and 2 select UTF-8, EUC-JP and Shift_JIS. Any other value downloads
+                ' nothing into kekka and leaves its text unchanged.
+                If My.Settings.エンコード = 0 Then
+                    ' StreamReader still honours a byte order mark, so a page with a BOM is decoded by
+                    ' the BOM, not the chosen encoding.
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 1 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 2 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                End If
             End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
@@ -55,25 +55,25 @@ TRY2:
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
             Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
-            If My.Settings.エンコード = 0 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 1 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 2 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            End If
+                If My.Settings.エンコード = 0 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 1 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 2 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                End If
             End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then
@@ -173,25 +173,25 @@ TRY2:
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim myWebClient As New System.Net.WebClient
             Using mystream As IO.Stream = myWebClient.OpenRead(Form1.Web.Url.ToString)
-            If My.Settings.エンコード = 0 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 1 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            ElseIf My.Settings.エンコード = 2 Then
-                Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
-                Dim s As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                kekka.Text = s
-            End If
+                If My.Settings.エンコード = 0 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("UTF-8"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 1 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("euc-jp"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                ElseIf My.Settings.エンコード = 2 Then
+                    Dim sr As New IO.StreamReader(mystream, System.Text.Encoding.GetEncoding("shift_jis"))
+                    Dim s As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    kekka.Text = s
+                End If
             End Using
         Catch ex As Exception
             If MessageBox.Show("""" & Form1.adrs.Text & """のソースの取得に失敗しました。", "軽量ブラウザ", MessageBoxButtons.RetryCancel, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Retry Then

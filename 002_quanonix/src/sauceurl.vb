@@ -19,27 +19,27 @@ Public Class sauceurl
             ' entered text.
             Using mystream As Stream = myWebClient.OpenRead(pas.Text)
 
-            ' Setting 0 decodes as UTF-8, 1 as EUC-JP, 2 as Shift_JIS; any other value fills
-            ' nothing but still closes the dialog.
-            If My.Settings.エンコード = 0 Then
-                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("UTF-8"))
-                Dim content As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                Sauce.kekka.Text = content
-            ElseIf My.Settings.エンコード = 1 Then
-                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("euc-jp"))
-                Dim content As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                Sauce.kekka.Text = content
-            ElseIf My.Settings.エンコード = 2 Then
-                Dim sr As New StreamReader(mystream, Encoding.GetEncoding("shift_jis"))
-                Dim content As String = sr.ReadToEnd()
-                sr.Close()
-                mystream.Close()
-                Sauce.kekka.Text = content
-            End If
+                ' Setting 0 decodes as UTF-8, 1 as EUC-JP, 2 as Shift_JIS; any other value fills
+                ' nothing but still closes the dialog.
+                If My.Settings.エンコード = 0 Then
+                    Dim sr As New StreamReader(mystream, Encoding.GetEncoding("UTF-8"))
+                    Dim content As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    Sauce.kekka.Text = content
+                ElseIf My.Settings.エンコード = 1 Then
+                    Dim sr As New StreamReader(mystream, Encoding.GetEncoding("euc-jp"))
+                    Dim content As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    Sauce.kekka.Text = content
+                ElseIf My.Settings.エンコード = 2 Then
+                    Dim sr As New StreamReader(mystream, Encoding.GetEncoding("shift_jis"))
+                    Dim content As String = sr.ReadToEnd()
+                    sr.Close()
+                    mystream.Close()
+                    Sauce.kekka.Text = content
+                End If
             End Using
             ' On failure this is skipped, so the dialog stays open for another try.
             Me.Close()
